@@ -1,0 +1,156 @@
+Partial Public Class Ind_Parallele_R_Leiter
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents tb_perm As System.Windows.Forms.TextBox
+    Friend WithEvents tb_laenge As System.Windows.Forms.TextBox
+    Friend WithEvents tb_a As System.Windows.Forms.TextBox
+    Friend WithEvents tb_r1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lb_out As System.Windows.Forms.TextBox
+    Friend WithEvents InputPanel1 As Microsoft.WindowsCE.Forms.InputPanel
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Ind_Parallele_R_Leiter))
+        Me.MainMenu1 = New System.Windows.Forms.MainMenu()
+        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.tb_perm = New System.Windows.Forms.TextBox()
+        Me.tb_laenge = New System.Windows.Forms.TextBox()
+        Me.tb_a = New System.Windows.Forms.TextBox()
+        Me.tb_r1 = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
+        Me.lb_out = New System.Windows.Forms.TextBox()
+        Me.InputPanel1 = New Microsoft.WindowsCE.Forms.InputPanel()
+        '
+        'MainMenu1
+        '
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem2)
+        '
+        'MenuItem1
+        '
+        Me.MenuItem1.Text = "Exit"
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Text = "Calculate"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(0, -32)
+        Me.PictureBox1.Size = New System.Drawing.Size(240, 296)
+        '
+        'tb_perm
+        '
+        Me.tb_perm.Location = New System.Drawing.Point(120, 152)
+        Me.tb_perm.Text = ""
+        '
+        'tb_laenge
+        '
+        Me.tb_laenge.Location = New System.Drawing.Point(120, 128)
+        Me.tb_laenge.Text = ""
+        '
+        'tb_a
+        '
+        Me.tb_a.Location = New System.Drawing.Point(120, 96)
+        Me.tb_a.Text = ""
+        '
+        'tb_r1
+        '
+        Me.tb_r1.Location = New System.Drawing.Point(120, 56)
+        Me.tb_r1.Text = ""
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(16, 128)
+        Me.Label4.Size = New System.Drawing.Size(100, 16)
+        Me.Label4.Text = "Length l [m]:"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(120, 80)
+        Me.Label3.Size = New System.Drawing.Size(100, 16)
+        Me.Label3.Text = "Distance a [m]:"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(120, 40)
+        Me.Label2.Size = New System.Drawing.Size(100, 16)
+        Me.Label2.Text = "Radius r1 [m]:"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(16, 152)
+        Me.Label1.Size = New System.Drawing.Size(100, 16)
+        Me.Label1.Text = "Permeability µ:"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
+        Me.PictureBox2.Location = New System.Drawing.Point(8, 40)
+        Me.PictureBox2.Size = New System.Drawing.Size(100, 80)
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.Image = CType(resources.GetObject("PictureBox3.Image"), System.Drawing.Image)
+        Me.PictureBox3.Size = New System.Drawing.Size(240, 32)
+        '
+        'lb_out
+        '
+        Me.lb_out.Location = New System.Drawing.Point(16, 176)
+        Me.lb_out.Multiline = True
+        Me.lb_out.ReadOnly = True
+        Me.lb_out.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.lb_out.Size = New System.Drawing.Size(208, 40)
+        Me.lb_out.Text = "Inductance [H]:"
+        '
+        'Ind_Parallele_R_Leiter
+        '
+        Me.Controls.Add(Me.lb_out)
+        Me.Controls.Add(Me.PictureBox3)
+        Me.Controls.Add(Me.tb_perm)
+        Me.Controls.Add(Me.tb_laenge)
+        Me.Controls.Add(Me.tb_a)
+        Me.Controls.Add(Me.tb_r1)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Menu = Me.MainMenu1
+        Me.Text = "Mobile Electronic"
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,120 @@
+Partial Public Class Ind_Ringpsule
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents tb_radius As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lb_out As System.Windows.Forms.TextBox
+
+    ' Erstellen einer Instanz der InputPanel-Klasse
+    Friend WithEvents InputPanel1 As Microsoft.WindowsCE.Forms.InputPanel
+
+    Friend WithEvents tb_d As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Ind_Ringpsule))
+        Me.MainMenu1 = New System.Windows.Forms.MainMenu
+        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MenuItem2 = New System.Windows.Forms.MenuItem
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.tb_d = New System.Windows.Forms.TextBox
+        Me.tb_radius = New System.Windows.Forms.TextBox
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox
+        Me.lb_out = New System.Windows.Forms.TextBox
+        Me.InputPanel1 = New Microsoft.WindowsCE.Forms.InputPanel
+        '
+        'MainMenu1
+        '
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem2)
+        '
+        'MenuItem1
+        '
+        Me.MenuItem1.Text = "Exit"
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Text = "Calculate"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(0, -32)
+        Me.PictureBox1.Size = New System.Drawing.Size(240, 296)
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
+        Me.PictureBox2.Size = New System.Drawing.Size(240, 32)
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(120, 112)
+        Me.Label2.Size = New System.Drawing.Size(112, 16)
+        Me.Label2.Text = "Diameter d [m]:"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(120, 56)
+        Me.Label1.Size = New System.Drawing.Size(104, 16)
+        Me.Label1.Text = "Radius R [m]:"
+        '
+        'tb_d
+        '
+        Me.tb_d.Location = New System.Drawing.Point(120, 128)
+        Me.tb_d.Text = ""
+        '
+        'tb_radius
+        '
+        Me.tb_radius.Location = New System.Drawing.Point(120, 72)
+        Me.tb_radius.Text = ""
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.Image = CType(resources.GetObject("PictureBox3.Image"), System.Drawing.Image)
+        Me.PictureBox3.Location = New System.Drawing.Point(8, 40)
+        Me.PictureBox3.Size = New System.Drawing.Size(112, 128)
+        '
+        'lb_out
+        '
+        Me.lb_out.Location = New System.Drawing.Point(16, 168)
+        Me.lb_out.Multiline = True
+        Me.lb_out.ReadOnly = True
+        Me.lb_out.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.lb_out.Size = New System.Drawing.Size(208, 48)
+        Me.lb_out.Text = "Inductance [H]:"
+        '
+        'Ind_Ringpsule
+        '
+        Me.Controls.Add(Me.lb_out)
+        Me.Controls.Add(Me.PictureBox3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.tb_d)
+        Me.Controls.Add(Me.tb_radius)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Menu = Me.MainMenu1
+        Me.Text = "Mobile Electronic"
+
+    End Sub
+
+End Class

@@ -1,0 +1,169 @@
+Partial Class Plattenkondensator_Typ2
+    Inherits System.Windows.Forms.Form
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents tb_epsilon2 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_epsilon1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents tb_abstand2 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_abstand1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents tb_flaeche As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lb_out As System.Windows.Forms.TextBox
+    Friend WithEvents InputPanel1 As Microsoft.WindowsCE.Forms.InputPanel
+
+    ' NOTE: The following procedure is required by the Windows Form Designer
+    ' It can be modified using the Windows Form Designer.  
+    ' Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Plattenkondensator_Typ2))
+        Me.MainMenu1 = New System.Windows.Forms.MainMenu
+        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MenuItem2 = New System.Windows.Forms.MenuItem
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.tb_epsilon2 = New System.Windows.Forms.TextBox
+        Me.tb_epsilon1 = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.tb_abstand2 = New System.Windows.Forms.TextBox
+        Me.tb_abstand1 = New System.Windows.Forms.TextBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.tb_flaeche = New System.Windows.Forms.TextBox
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox
+        Me.lb_out = New System.Windows.Forms.TextBox
+        Me.InputPanel1 = New Microsoft.WindowsCE.Forms.InputPanel
+        '
+        'MainMenu1
+        '
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem2)
+        '
+        'MenuItem1
+        '
+        Me.MenuItem1.Text = "Exit"
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Text = "Calculate"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(0, -24)
+        Me.PictureBox1.Size = New System.Drawing.Size(240, 296)
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(56, 176)
+        Me.Label5.Size = New System.Drawing.Size(56, 16)
+        Me.Label5.Text = "Epsilon 2:"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'tb_epsilon2
+        '
+        Me.tb_epsilon2.Location = New System.Drawing.Point(120, 176)
+        Me.tb_epsilon2.Text = ""
+        '
+        'tb_epsilon1
+        '
+        Me.tb_epsilon1.Location = New System.Drawing.Point(120, 152)
+        Me.tb_epsilon1.Text = ""
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(56, 152)
+        Me.Label4.Size = New System.Drawing.Size(56, 16)
+        Me.Label4.Text = "Epsilon 1:"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'tb_abstand2
+        '
+        Me.tb_abstand2.Location = New System.Drawing.Point(120, 128)
+        Me.tb_abstand2.Text = ""
+        '
+        'tb_abstand1
+        '
+        Me.tb_abstand1.Location = New System.Drawing.Point(120, 96)
+        Me.tb_abstand1.Text = ""
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(16, 128)
+        Me.Label3.Size = New System.Drawing.Size(100, 16)
+        Me.Label3.Text = "Distance d2 [m]:"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(120, 80)
+        Me.Label2.Size = New System.Drawing.Size(100, 16)
+        Me.Label2.Text = "Distance d1 [m]:"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(120, 40)
+        Me.Label1.Size = New System.Drawing.Size(100, 16)
+        Me.Label1.Text = "Area [m2]:"
+        '
+        'tb_flaeche
+        '
+        Me.tb_flaeche.Location = New System.Drawing.Point(120, 56)
+        Me.tb_flaeche.Text = ""
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
+        Me.PictureBox2.Location = New System.Drawing.Point(16, 32)
+        Me.PictureBox2.Size = New System.Drawing.Size(100, 96)
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.Image = CType(resources.GetObject("PictureBox3.Image"), System.Drawing.Image)
+        Me.PictureBox3.Size = New System.Drawing.Size(240, 32)
+        '
+        'lb_out
+        '
+        Me.lb_out.Location = New System.Drawing.Point(16, 200)
+        Me.lb_out.Multiline = True
+        Me.lb_out.ReadOnly = True
+        Me.lb_out.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.lb_out.Size = New System.Drawing.Size(204, 40)
+        Me.lb_out.Text = "Capacity [F]:"
+        '
+        'Plattenkondensator_Typ2
+        '
+        Me.Controls.Add(Me.lb_out)
+        Me.Controls.Add(Me.PictureBox3)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.tb_epsilon2)
+        Me.Controls.Add(Me.tb_epsilon1)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.tb_abstand2)
+        Me.Controls.Add(Me.tb_abstand1)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.tb_flaeche)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Menu = Me.MainMenu1
+        Me.Text = "Mobile Electronic"
+
+    End Sub
+
+End Class
