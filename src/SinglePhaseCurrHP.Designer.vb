@@ -80,7 +80,7 @@ Partial Class SinglePhaseCurrHP
         '
         Me.Label2.Location = New System.Drawing.Point(24, 72)
         Me.Label2.Size = New System.Drawing.Size(72, 16)
-        Me.Label2.Text = "Power [W]:"
+        Me.Label2.Text = "Horse Power:"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'tb_power
