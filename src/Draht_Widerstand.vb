@@ -153,7 +153,9 @@ Partial Public Class Draht_Widerstand
                 ' This is the square of the skin depth, 2/(omega*mu0*sigma) with mu0 = 4*pi*1e-7.
                 ' Copper at 50 Hz gives about 8.6e-5 m², a depth near 9.3 mm.
                 mu = 2 / (2 * Math.PI * frequenz * 4 * Math.PI * 10 ^ -7 * prospin)
-                widerstand = Rbd * laenge / (4 * radius * Math.PI * Math.Sqrt(mu))
+                ' The current flows in a skin of area 2*pi*r*depth. Once the depth reaches half the
+                ' radius that is the whole cross-section, so R[AC] never falls below R[DC].
+                widerstand = Rbd * laenge / Math.Min(radius * radius * Math.PI, 2 * radius * Math.PI * Math.Sqrt(mu))
                 lb_out.Text = widerstand & " Ohm"
             End If
         End If

@@ -117,7 +117,7 @@ Partial Public Class Form3
         Me.RadioButton7.Text = "V = I * R"
         Me.RadioButton8.Location = New System.Drawing.Point(152, 24)
         Me.RadioButton8.Size = New System.Drawing.Size(64, 20)
-        Me.RadioButton8.Text = "I = W/R"
+        Me.RadioButton8.Text = "I² = W/R"
         Me.RadioButton9.Location = New System.Drawing.Point(80, 24)
         Me.RadioButton9.Size = New System.Drawing.Size(72, 20)
         Me.RadioButton9.Text = "R = V²/W"

@@ -114,7 +114,7 @@ Public Class Form3
                 If i = 0 Then
                     MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                 Else
-                    TextBox3.Text = CType(w / i, String)
+                    TextBox3.Text = CType(CType(w / Math.Pow(CType(i, Double), 2), Double), String)
                 End If
             End If
 
@@ -122,7 +122,7 @@ Public Class Form3
             If RadioButton1.Checked = True Then
                 i = CType(TextBox5.Text, Decimal)
                 r = CType(TextBox3.Text, Decimal)
-                TextBox1.Text = CType(r * i, String)
+                TextBox1.Text = CType(CType(r, Double) * Math.Pow(CType(i, Double), 2), String)
             End If
 
             If RadioButton4.Checked = True Then
@@ -134,7 +134,7 @@ Public Class Form3
                 If r = 0 Then
                     MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                 Else
-                    TextBox5.Text = CType(w / r, String)
+                    TextBox5.Text = CType(Math.Pow(CType(w / r, Double), 0.5), String)
                 End If
             End If
         End If
@@ -258,6 +258,14 @@ Public Class Form3
     End Sub
 
     Private Sub TextBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.LostFocus
+        InputPanel1.Enabled = False
+    End Sub
+
+    Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
+        InputPanel1.Enabled = True
+    End Sub
+
+    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
         InputPanel1.Enabled = False
     End Sub
 

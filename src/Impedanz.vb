@@ -47,8 +47,8 @@ Public Class Impedanz
                 Dim imp As Decimal
                 Dim xl As Decimal = 6.283185307179586 * f * l
                 Dim xc As Decimal = -1 / (6.283185307179586 * f * c)
-                ' Zero r, or xl + xc equal to zero, also throws here.
-                imp = 1 / Math.Sqrt((1 / r) * (1 / r) + (1 / (xl + xc)) * (1 / (xl + xc)))
+                ' The admittance adds the susceptances 1/xl + 1/xc. Zero r or l also throws here.
+                imp = 1 / Math.Sqrt((1 / r) * (1 / r) + (1 / xl + 1 / xc) * (1 / xl + 1 / xc))
                 Me.tb_xl.Text = xl
                 Me.tb_xc.Text = xc
                 Me.tb_imp.Text = imp

@@ -356,6 +356,12 @@ Public Class Leitungsquer
 
     Private Sub MenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         Dim Ampere As Decimal
+        ' Every lookup below indexes its table with the cross-section, and the temperature step with
+        ' the ambient temperature, so neither may be left unselected.
+        If cb_material.SelectedIndex = -1 Or (MenuItem5.Checked And ComboBox1.SelectedIndex = -1) Then
+            MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
+            Exit Sub
+        End If
         ' The branches compare the combo text with the literals added in akku_Load. Renaming an
         ' entry in quer, art, ad or bt makes its branch unreachable.
         If querschnitt.Text = "PVC" Then
@@ -365,8 +371,6 @@ Public Class Leitungsquer
                     ' message is shown, but the 0 is still written to TextBox1 and Ampere, so the
                     ' later temperature step also yields 0.
                     If amp_1_1_1(cb_material.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    ' SelectedIndex is -1 when no cross-section is chosen, which lies outside the
-                    ' array. A cross-section must be selected before Start.
                     TextBox1.Text = (amp_1_1_1(cb_material.SelectedIndex))
                     Ampere = amp_1_1_1(cb_material.SelectedIndex)
                 ElseIf adern.Text = "3" Then

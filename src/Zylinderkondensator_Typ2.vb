@@ -34,7 +34,8 @@ Public Class Zylinderkondensator_Typ2
         ' throws DivideByZeroException. Both ratios equal to 1 give Infinity, and a negative ratio
         ' gives NaN; either fails the Decimal conversion.
         cap = (2 * Math.PI * laenge) / ((1 / eps_1) * Math.Log(rad2 / rad1) + (1 / eps_2) * Math.Log(rad3 / rad2))
-        'complete equation here is: cap = cap*epsilon0
+        ' Epsilon 1 and 2 are absolute permittivities, as in the other capacity dialogs, so
+        ' epsilon0 is already in them.
 
         lb_out.Text = ("Capacity [F]: " & cap)
 

@@ -32,7 +32,7 @@ Public Class OtherCalculatorTests
 
     ''' <summary>
     ''' R 24, V 12, I 0.5 and W 6 stand in their boxes; the checked formula and quantity recompute
-    ''' one of them. "I = W/R" takes its quantities as that formula reads.
+    ''' one of them.
     ''' </summary>
     <Theory>
     <InlineData("V = W/I", "Voltage", 12)>
@@ -41,9 +41,9 @@ Public Class OtherCalculatorTests
     <InlineData("V = I * R", "Resistance", 24)>
     <InlineData("V = I * R", "Voltage", 12)>
     <InlineData("V = I * R", "Current", 0.5)>
-    <InlineData("I = W/R", "Resistance", 12)>
-    <InlineData("I = W/R", "Power", 12)>
-    <InlineData("I = W/R", "Current", 0.25)>
+    <InlineData("I² = W/R", "Resistance", 24)>
+    <InlineData("I² = W/R", "Power", 6)>
+    <InlineData("I² = W/R", "Current", 0.5)>
     <InlineData("R = V²/W", "Power", 6)>
     <InlineData("R = V²/W", "Voltage", 12)>
     <InlineData("R = V²/W", "Resistance", 24)>
@@ -107,15 +107,20 @@ Public Class OtherCalculatorTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' At 50 Hz the skin depth (9.3 mm) exceeds the 0.5 mm radius, so AC gives the DC value; at
+    ''' 1 MHz the current flows in a skin 0.066 mm deep.
+    ''' </summary>
     <Theory>
-    <InlineData(True, 0.216451)>
-    <InlineData(False, 0.00291548)>
-    Sub WireResistanceDCAndAC(ByVal dc As Boolean, ByVal expected As Double)
+    <InlineData(True, "50", 0.216451)>
+    <InlineData(False, "50", 0.216451)>
+    <InlineData(False, "1000000", 0.824621)>
+    Sub WireResistanceDCAndAC(ByVal dc As Boolean, ByVal frequency As String, ByVal expected As Double)
         Using f As New Draht_Widerstand
             f.Show()
             f.cb_material.SelectedItem = "Copper"
             f.rb_dc.Checked = dc : f.rb_ac.Checked = Not dc
-            f.tb_laenge.Text = "10" : f.tb_radius.Text = "0.5" : f.tb_frequenz.Text = "50"
+            f.tb_laenge.Text = "10" : f.tb_radius.Text = "0.5" : f.tb_frequenz.Text = frequency
             f.MenuItem2.PerformClick()
             Shows("", expected, f.lb_out.Text, " Ohm")
         End Using
@@ -137,7 +142,7 @@ Public Class OtherCalculatorTests
 
     <Theory>
     <InlineData(True, 10.00861)>
-    <InlineData(False, 0.414705)>
+    <InlineData(False, 9.999914)>
     Sub ImpedanceInSeriesAndParallel(ByVal series As Boolean, ByVal expected As Double)
         Using f As New Impedanz
             f.rb1.Checked = series : f.rb2.Checked = Not series
@@ -205,6 +210,27 @@ Public Class OtherCalculatorTests
             Dim seen As List(Of String) = Modal.Shown(Sub() f.MenuItem2.PerformClick())
             Assert.Equal(If(message = "", {}, {message}), seen)
             Assert.Equal(expected, f.TextBox1.Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Start with no cross-section, or with the temperature option but no ambient temperature,
+    ''' says "Wrong Input" and writes nothing.
+    ''' </summary>
+    <Theory>
+    <InlineData("", False)>
+    <InlineData("2.5", True)>
+    Sub CableWidthWithoutASelectionSaysWrongInput(ByVal width As String, ByVal temperature As Boolean)
+        Using f As New Leitungsquer
+            f.Show()
+            f.cb_material.SelectedItem = If(width = "", Nothing, CObj(CDec(width)))
+            f.querschnitt.SelectedItem = "PVC" : f.verlegeart.SelectedItem = "Tube" : f.adern.SelectedIndex = 0
+            If temperature Then
+                f.MenuItem5.PerformClick()
+                f.ComboBox2.SelectedItem = 70
+            End If
+            Assert.Equal({"Wrong Input"}, Modal.Shown(Sub() f.MenuItem2.PerformClick()))
+            Assert.Equal("Output in Ampere!", f.TextBox1.Text)
         End Using
     End Sub
 
