@@ -82,6 +82,14 @@ Public Class Ind_SpuleRingkern
         InputPanel1.Enabled = True
     End Sub
 
+    Private Sub tb_r1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_r1.LostFocus
+        InputPanel1.Enabled = False
+    End Sub
+
+    Private Sub tb_r2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_r2.GotFocus
+        InputPanel1.Enabled = True
+    End Sub
+
     Private Sub tb_r2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_r2.LostFocus
         InputPanel1.Enabled = False
     End Sub

@@ -20,10 +20,13 @@ Partial Public Class stern_dreieck
         Label9.Visible = True
         Label10.Visible = True
         Label11.Visible = True
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        TextBox6.Text = ""
         Dim R, S, T As Decimal
         ' With Option Strict Off the text converts implicitly, so non-numeric input throws here
-        ' and the caller shows "Wrong Input". The labels have already switched, while the outputs
-        ' keep their old values.
+        ' and the caller shows "Wrong Input". The labels have already switched and the outputs
+        ' are cleared, so no old result stands under the new labels.
         R = TextBox1.Text
         S = TextBox2.Text
         T = TextBox3.Text
@@ -39,6 +42,9 @@ Partial Public Class stern_dreieck
         Label9.Visible = False
         Label10.Visible = False
         Label11.Visible = False
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        TextBox6.Text = ""
         Dim R, S, T As Decimal
         R = TextBox1.Text
         S = TextBox2.Text
