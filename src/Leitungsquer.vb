@@ -1,6 +1,7 @@
 ''' <summary>
-''' This form looks up the permitted current from the tables filled in akku_Load. Start computes the
-''' value, and Option, Temperature toggles the ambient and operating temperature correction.
+''' This form looks up the permitted current from the tables filled in Leitungsquer_Load. Start
+''' computes the value, and Option, Temperature toggles the ambient and operating temperature
+''' correction.
 ''' </summary>
 Public Class Leitungsquer
 
@@ -31,7 +32,7 @@ Public Class Leitungsquer
     Dim amp_1_1_1(15), amp_1_1_2(15), amp_1_2_1(15), amp_1_2_2(15), amp_1_3_1(15), amp_1_3_2(15) As Decimal
     Dim amp_2_1_1(15), amp_2_1_2(15), amp_2_2_1(15), amp_2_2_2(15), amp_2_3_1(15), amp_2_3_2(15) As Decimal
 
-    Private Sub akku_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Leitungsquer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         grad_1_1(0) = 1.22
         grad_1_1(1) = 1.17
         grad_1_1(2) = 1.12
@@ -362,8 +363,8 @@ Public Class Leitungsquer
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
-        ' The branches compare the combo text with the literals added in akku_Load. Renaming an
-        ' entry in quer, art, ad or bt makes its branch unreachable.
+        ' The branches compare the combo text with the literals added in Leitungsquer_Load. Renaming
+        ' an entry in quer, art, ad or bt makes its branch unreachable.
         If querschnitt.Text = "PVC" Then
             If verlegeart.Text = "Tube" Then
                 If adern.Text = "2" Then

@@ -26,7 +26,7 @@ Partial Public Class LumIntLight
         End If
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb1.CheckedChanged
+    Private Sub rb1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb1.CheckedChanged
         ' CheckedChanged also fires for the button being cleared. Exiting there keeps it from
         ' undoing the newly checked button's settings.
         If Not rb1.Checked Then Exit Sub
@@ -35,14 +35,14 @@ Partial Public Class LumIntLight
         tb_solidangle.Enabled = True
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb2.CheckedChanged
+    Private Sub rb2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb2.CheckedChanged
         If Not rb2.Checked Then Exit Sub
         tb_lumint.Enabled = True
         tb_lumflux.Enabled = False
         tb_solidangle.Enabled = True
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb3.CheckedChanged
+    Private Sub rb3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb3.CheckedChanged
         If Not rb3.Checked Then Exit Sub
         tb_lumint.Enabled = True
         tb_lumflux.Enabled = True

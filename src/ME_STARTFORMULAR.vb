@@ -34,11 +34,10 @@ Public Class ME_STARTFORMULAR
     End Sub
 
     ''' <summary>
-    ''' Handles AfterSelect even though the name says Click. Each leaf is matched only by its Text,
-    ''' so every string here must equal the Text set in InitializeComponent, character for
-    ''' character. Renaming a node there silently disconnects its calculator.
+    ''' Each leaf is matched only by its Text, so every string here must equal the Text set in
+    ''' InitializeComponent, character for character. Renaming a node there silently disconnects its calculator.
     ''' </summary>
-    Private Sub TreeView1_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         ' Group nodes such as "Capacity Calculation" match no branch, so selecting them only
         ' expands the tree. Node texts must stay unique across the whole tree, because the first
         ' matching branch wins. "Parallel Conductor - C" and "Parallel Conductor" are different
