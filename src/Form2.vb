@@ -8,7 +8,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Public Sub temp()
+    Public Sub enter()
         Dim _ib, _ukt As Decimal
         _ukt = CType(TextK.Text, Decimal)
         _ib = CType(TextIf.Text, Decimal)
@@ -25,9 +25,9 @@ Partial Public Class Form2
         ' This hides the soft keyboard. Focusing either input box shows it again.
         InputPanel1.Enabled = False
 
-        ' Every failure in temp ends in one "Wrong Input" message, and TextR keeps its old value.
+        ' Every failure in enter ends in one "Wrong Input" message, and TextR keeps its old value.
         Try
-            Call temp()
+            Call enter()
         Catch ex As Exception
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
         End Try

@@ -23,7 +23,7 @@ Public Class Form3
     ''' the third. Parse and overflow errors are left to the caller. If the checked quantity has no
     ''' block under the chosen formula, nothing is written and no message appears.
     ''' </summary>
-    Sub temp()
+    Sub enter()
         ' TextBox3, TextBox4, TextBox5 and TextBox1 sit beside the Resistance, Voltage, Current
         ' and Power buttons; r, v, i and w are always read from those same boxes.
         Dim w, i, r, v As Decimal
@@ -225,10 +225,10 @@ Public Class Form3
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         'call our working calculator logic function.
         InputPanel1.Enabled = False
-        ' Any exception from temp, such as a bad number or a Decimal overflow, ends in one generic
+        ' Any exception from enter, such as a bad number or a Decimal overflow, ends in one generic
         ' message. Every block writes its box last, so a failure leaves all boxes unchanged.
         Try
-            temp()
+            enter()
         Catch ex As Exception
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
         End Try

@@ -17,7 +17,7 @@ Public Class Impedanz
 
     End Sub
 
-    Public Sub temp()
+    Public Sub enter()
         ' If any field is empty nothing happens: no message, and earlier results stay shown.
         If Me.tb_f.Text <> "" And Me.tb_r.Text <> "" And Me.tb_l.Text <> "" And Me.tb_c.Text <> "" Then
             If rb1.Checked = True Then
@@ -64,7 +64,7 @@ Public Class Impedanz
         ' fails.
         Me.InputPanel1.Enabled = False
         Try
-            temp()
+            enter()
         Catch ex As Exception
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
 

@@ -15,7 +15,7 @@ Public Class spannung_strom
         Me.Close()
     End Sub
 
-    Public Sub temp()
+    Public Sub enter()
         ' CDec throws on empty or non-numeric text; the result boxes are written only at the end.
         Dim u As Decimal = CDec(tb_u.Text)
         Dim f As Decimal = CDec(tb_f.Text)
@@ -37,7 +37,7 @@ Public Class spannung_strom
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         InputPanel1.Enabled = False
         Try
-            temp()
+            enter()
         Catch ex As Exception
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
         End Try

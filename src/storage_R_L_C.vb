@@ -16,7 +16,7 @@ Public Class storage_R_L_C
         Me.Close()
     End Sub
 
-    Public Sub temp()
+    Public Sub enter()
         ' CDec throws on empty or non-numeric text, and lb_out keeps its previous result.
         Dim x As Decimal = CDec(tb_value.Text)
         Dim w As Decimal
@@ -40,7 +40,7 @@ Public Class storage_R_L_C
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         InputPanel1.Enabled = False
         Try
-            temp()
+            enter()
         Catch ex As Exception
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
         End Try
