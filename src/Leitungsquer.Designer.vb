@@ -14,10 +14,10 @@ Partial Class Leitungsquer
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents cb_material As System.Windows.Forms.ComboBox
+    Friend WithEvents querschnitt As System.Windows.Forms.ComboBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents querschnitt As System.Windows.Forms.ComboBox
+    Friend WithEvents cb_material As System.Windows.Forms.ComboBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents label As System.Windows.Forms.Label
@@ -51,10 +51,10 @@ Partial Class Leitungsquer
         Me.MenuItem4 = New System.Windows.Forms.MenuItem
         Me.MenuItem5 = New System.Windows.Forms.MenuItem
         Me.Label1 = New System.Windows.Forms.Label
-        Me.cb_material = New System.Windows.Forms.ComboBox
+        Me.querschnitt = New System.Windows.Forms.ComboBox
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
-        Me.querschnitt = New System.Windows.Forms.ComboBox
+        Me.cb_material = New System.Windows.Forms.ComboBox
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
         Me.PictureBox4 = New System.Windows.Forms.PictureBox
         Me.label = New System.Windows.Forms.Label
@@ -127,10 +127,10 @@ Partial Class Leitungsquer
         Me.Label1.Text = "Width:"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'cb_material
+        'querschnitt
         '
-        Me.cb_material.Location = New System.Drawing.Point(136, 40)
-        Me.cb_material.Size = New System.Drawing.Size(80, 21)
+        Me.querschnitt.Location = New System.Drawing.Point(136, 40)
+        Me.querschnitt.Size = New System.Drawing.Size(80, 21)
         '
         'TextBox1
         '
@@ -148,10 +148,10 @@ Partial Class Leitungsquer
         Me.Label2.Text = "Material:"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'querschnitt
+        'cb_material
         '
-        Me.querschnitt.Location = New System.Drawing.Point(136, 64)
-        Me.querschnitt.Size = New System.Drawing.Size(80, 21)
+        Me.cb_material.Location = New System.Drawing.Point(136, 64)
+        Me.cb_material.Size = New System.Drawing.Size(80, 21)
         '
         'PictureBox3
         '
@@ -259,10 +259,10 @@ Partial Class Leitungsquer
         Me.Controls.Add(Me.verlegeart)
         Me.Controls.Add(Me.PictureBox3)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.querschnitt)
+        Me.Controls.Add(Me.cb_material)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.cb_material)
+        Me.Controls.Add(Me.querschnitt)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.lb_out)

@@ -14,10 +14,10 @@ Public Class Leitungsquer
     End Sub
 
     ''' <summary>
-    ''' The upper bounds are inclusive, so mat and ut hold 16 entries and quer and art hold 3. The
+    ''' The upper bounds are inclusive, so quer and ut hold 16 entries and mat and art hold 3. The
     ''' Load handler fills the combos in array order, so each SelectedIndex equals the array index.
     ''' </summary>
-    Dim mat(15) As Decimal, quer(2), art(2) As String, ad(1), bt(1) As Integer, ut(15) As Integer
+    Dim quer(15) As Decimal, mat(2), art(2) As String, ad(1), bt(1) As Integer, ut(15) As Integer
     ''' <summary>
     ''' These are correction factors indexed like ut, the ambient temperature list. grad_1_1 is used
     ''' when 70 is chosen in ComboBox2 and grad_1_2 when 90 is chosen. Both equal 1 at index 4 (30
@@ -27,7 +27,7 @@ Public Class Leitungsquer
     ''' <summary>
     ''' Table names follow the branches in MenuItem2_Click. The first digit is the insulation (1
     ''' PVC, 2 VPE or XLPE), the second is the laying method (1 Tube, 2 Wall, 3 Air) and the third
-    ''' is the core count (1 two, 2 three). Each table has 16 entries, indexed like mat.
+    ''' is the core count (1 two, 2 three). Each table has 16 entries, indexed like quer.
     ''' </summary>
     Dim amp_1_1_1(15), amp_1_1_2(15), amp_1_2_1(15), amp_1_2_2(15), amp_1_3_1(15), amp_1_3_2(15) As Decimal
     Dim amp_2_1_1(15), amp_2_1_2(15), amp_2_2_1(15), amp_2_2_2(15), amp_2_3_1(15), amp_2_3_2(15) As Decimal
@@ -263,25 +263,25 @@ Public Class Leitungsquer
 
         ' The order here defines the index used for every amp table. Inserting or reordering a
         ' size shifts all lookups.
-        mat(0) = 1.5
-        mat(1) = 2.5
-        mat(2) = 4
-        mat(3) = 6
-        mat(4) = 10
-        mat(5) = 16
-        mat(6) = 25
-        mat(7) = 35
-        mat(8) = 50
-        mat(9) = 70
-        mat(10) = 95
-        mat(11) = 120
-        mat(12) = 150
-        mat(13) = 185
-        mat(14) = 240
-        mat(15) = 300
-        quer(0) = ("PVC")
-        quer(1) = ("VPE")
-        quer(2) = ("XLPE")
+        quer(0) = 1.5
+        quer(1) = 2.5
+        quer(2) = 4
+        quer(3) = 6
+        quer(4) = 10
+        quer(5) = 16
+        quer(6) = 25
+        quer(7) = 35
+        quer(8) = 50
+        quer(9) = 70
+        quer(10) = 95
+        quer(11) = 120
+        quer(12) = 150
+        quer(13) = 185
+        quer(14) = 240
+        quer(15) = 300
+        mat(0) = ("PVC")
+        mat(1) = ("VPE")
+        mat(2) = ("XLPE")
         art(0) = ("Tube")
         art(1) = ("Wall")
         art(2) = ("Air")
@@ -309,18 +309,18 @@ Public Class Leitungsquer
         ut(15) = 85
 
         Dim i, j, k As Integer
-        cb_material.Items.Clear()
+        querschnitt.Items.Clear()
         ' The Clear calls keep the items from doubling if Load runs again.
         For j = 0 To 15
-            cb_material.Items.Add(mat(j))
+            querschnitt.Items.Add(quer(j))
         Next
         ComboBox1.Items.Clear()
         For j = 0 To 15
             ComboBox1.Items.Add(ut(j))
         Next
-        querschnitt.Items.Clear()
+        cb_material.Items.Clear()
         For k = 0 To 2
-            querschnitt.Items.Add(quer(k))
+            cb_material.Items.Add(mat(k))
         Next
         verlegeart.Items.Clear()
         For k = 0 To 2
@@ -340,8 +340,8 @@ Public Class Leitungsquer
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         ' Index 0 is PVC, and indexes 1 and 2 share one text. With nothing selected (-1), no
         ' message appears.
-        If querschnitt.SelectedIndex = 0 Then MessageBox.Show("Ambient Temperature: 70 °C;Working Temperature: 30 °C", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-        If querschnitt.SelectedIndex = 1 Or querschnitt.SelectedIndex = 2 Then MessageBox.Show("Ambient Temperature: 90 °C;Working Temperature: 30 °C", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        If cb_material.SelectedIndex = 0 Then MessageBox.Show("Ambient Temperature: 70 °C;Working Temperature: 30 °C", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        If cb_material.SelectedIndex = 1 Or cb_material.SelectedIndex = 2 Then MessageBox.Show("Ambient Temperature: 90 °C;Working Temperature: 30 °C", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
@@ -359,73 +359,73 @@ Public Class Leitungsquer
         Dim Ampere As Decimal
         ' Every lookup below indexes its table with the cross-section, and the temperature step with
         ' the ambient temperature, so neither may be left unselected.
-        If cb_material.SelectedIndex = -1 Or (MenuItem5.Checked And ComboBox1.SelectedIndex = -1) Then
+        If querschnitt.SelectedIndex = -1 Or (MenuItem5.Checked And ComboBox1.SelectedIndex = -1) Then
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
         ' The branches compare the combo text with the literals added in Leitungsquer_Load. Renaming
-        ' an entry in quer, art, ad or bt makes its branch unreachable.
-        If querschnitt.Text = "PVC" Then
+        ' an entry in mat, art, ad or bt makes its branch unreachable.
+        If cb_material.Text = "PVC" Then
             If verlegeart.Text = "Tube" Then
                 If adern.Text = "2" Then
                     ' A zero entry means the table has no value for this cross-section. The
                     ' message is shown, but the 0 is still written to TextBox1 and Ampere, so the
                     ' later temperature step also yields 0.
-                    If amp_1_1_1(cb_material.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    TextBox1.Text = (amp_1_1_1(cb_material.SelectedIndex))
-                    Ampere = amp_1_1_1(cb_material.SelectedIndex)
+                    If amp_1_1_1(querschnitt.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    TextBox1.Text = (amp_1_1_1(querschnitt.SelectedIndex))
+                    Ampere = amp_1_1_1(querschnitt.SelectedIndex)
                 ElseIf adern.Text = "3" Then
-                    If amp_1_1_2(cb_material.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    Ampere = amp_1_1_2(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_1_1_2(cb_material.SelectedIndex))
+                    If amp_1_1_2(querschnitt.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    Ampere = amp_1_1_2(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_1_1_2(querschnitt.SelectedIndex))
                 End If
             ElseIf verlegeart.Text = "Wall" Then
                 If adern.Text = "2" Then
-                    If amp_1_2_1(cb_material.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    Ampere = amp_1_2_1(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_1_2_1(cb_material.SelectedIndex))
+                    If amp_1_2_1(querschnitt.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    Ampere = amp_1_2_1(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_1_2_1(querschnitt.SelectedIndex))
                 ElseIf adern.Text = "3" Then
-                    If amp_1_2_2(cb_material.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    Ampere = amp_1_2_2(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_1_2_2(cb_material.SelectedIndex))
+                    If amp_1_2_2(querschnitt.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    Ampere = amp_1_2_2(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_1_2_2(querschnitt.SelectedIndex))
                 End If
             ElseIf verlegeart.Text = "Air" Then
                 If adern.Text = "2" Then
                     ' The Air tables are filled for all 16 cross-sections, so no zero check is
                     ' needed here.
-                    Ampere = amp_1_3_1(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_1_3_1(cb_material.SelectedIndex))
+                    Ampere = amp_1_3_1(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_1_3_1(querschnitt.SelectedIndex))
                 ElseIf adern.Text = "3" Then
-                    Ampere = amp_1_3_2(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_1_3_2(cb_material.SelectedIndex))
+                    Ampere = amp_1_3_2(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_1_3_2(querschnitt.SelectedIndex))
                 End If
             End If
-        ElseIf querschnitt.Text = "VPE" Or querschnitt.Text = "XLPE" Then
+        ElseIf cb_material.Text = "VPE" Or cb_material.Text = "XLPE" Then
             If verlegeart.Text = "Tube" Then
                 If adern.Text = "2" Then
-                    If amp_2_1_1(cb_material.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    Ampere = amp_2_1_1(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_2_1_1(cb_material.SelectedIndex))
+                    If amp_2_1_1(querschnitt.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    Ampere = amp_2_1_1(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_2_1_1(querschnitt.SelectedIndex))
                 ElseIf adern.Text = "3" Then
-                    If amp_2_1_2(cb_material.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    Ampere = amp_2_1_2(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_2_1_2(cb_material.SelectedIndex))
+                    If amp_2_1_2(querschnitt.SelectedIndex) = "0" Then MessageBox.Show("Not allowed", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    Ampere = amp_2_1_2(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_2_1_2(querschnitt.SelectedIndex))
                 End If
             ElseIf verlegeart.Text = "Wall" Then
                 If adern.Text = "2" Then
-                    Ampere = amp_2_2_1(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_2_2_1(cb_material.SelectedIndex))
+                    Ampere = amp_2_2_1(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_2_2_1(querschnitt.SelectedIndex))
                 ElseIf adern.Text = "3" Then
-                    Ampere = amp_2_2_2(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_2_2_2(cb_material.SelectedIndex))
+                    Ampere = amp_2_2_2(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_2_2_2(querschnitt.SelectedIndex))
                 End If
             ElseIf verlegeart.Text = "Air" Then
                 If adern.Text = "2" Then
-                    Ampere = amp_2_3_1(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_2_3_1(cb_material.SelectedIndex))
+                    Ampere = amp_2_3_1(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_2_3_1(querschnitt.SelectedIndex))
                 ElseIf adern.Text = "3" Then
-                    Ampere = amp_2_3_2(cb_material.SelectedIndex)
-                    TextBox1.Text = (amp_2_3_2(cb_material.SelectedIndex))
+                    Ampere = amp_2_3_2(querschnitt.SelectedIndex)
+                    TextBox1.Text = (amp_2_3_2(querschnitt.SelectedIndex))
                 End If
             End If
         End If

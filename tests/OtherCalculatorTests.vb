@@ -201,8 +201,8 @@ Public Class OtherCalculatorTests
     Sub CableWidth(ByVal width As String, ByVal temperature As Boolean, ByVal expected As String, ByVal message As String)
         Using f As New Leitungsquer
             f.Show()
-            f.cb_material.SelectedIndex = f.cb_material.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList().IndexOf(width)
-            f.querschnitt.SelectedItem = "PVC" : f.verlegeart.SelectedItem = "Tube" : f.adern.SelectedIndex = 0
+            f.querschnitt.SelectedIndex = f.querschnitt.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList().IndexOf(width)
+            f.cb_material.SelectedItem = "PVC" : f.verlegeart.SelectedItem = "Tube" : f.adern.SelectedIndex = 0
             If temperature Then
                 f.MenuItem5.PerformClick()
                 f.ComboBox1.SelectedItem = 40 : f.ComboBox2.SelectedItem = 70
@@ -223,8 +223,8 @@ Public Class OtherCalculatorTests
     Sub CableWidthWithoutASelectionSaysWrongInput(ByVal width As String, ByVal temperature As Boolean)
         Using f As New Leitungsquer
             f.Show()
-            f.cb_material.SelectedItem = If(width = "", Nothing, CObj(CDec(width)))
-            f.querschnitt.SelectedItem = "PVC" : f.verlegeart.SelectedItem = "Tube" : f.adern.SelectedIndex = 0
+            f.querschnitt.SelectedItem = If(width = "", Nothing, CObj(CDec(width)))
+            f.cb_material.SelectedItem = "PVC" : f.verlegeart.SelectedItem = "Tube" : f.adern.SelectedIndex = 0
             If temperature Then
                 f.MenuItem5.PerformClick()
                 f.ComboBox2.SelectedItem = 70
