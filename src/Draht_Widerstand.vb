@@ -90,7 +90,7 @@ Partial Public Class Draht_Widerstand
     Public Sub enter()
 
         Dim frequenz As Integer
-        Dim Rbd, laenge, radius, prospin, mu As Decimal
+        Dim rho, laenge, radius, kappa, delta2 As Decimal
         Dim widerstand As Decimal
 
         '//// Factors for specific resistance in Ohm*m
@@ -134,7 +134,7 @@ Partial Public Class Draht_Widerstand
 
         ' With no material selected, SelectedIndex is -1 and this throws. Like any unreadable
         ' number below, it ends in the "Wrong Input" message from MenuItem2_Click.
-        Rbd = WStdArray(cb_material.SelectedIndex)
+        rho = WStdArray(cb_material.SelectedIndex)
         laenge = CDec(tb_laenge.Text)
         ' Radius is entered in millimetres, so 0.5 mm becomes 0.0005 m.
         radius = CDbl(tb_radius.Text) * 0.001
@@ -142,20 +142,20 @@ Partial Public Class Draht_Widerstand
         If mode = 0 Then
             ' R = rho*L/(pi*r^2). Copper, 10 m, 0.5 mm radius: 1.7e-8*10/7.854e-7 gives about
             ' 0.216 Ohm.
-            widerstand = Rbd * laenge / (radius * radius * Math.PI)
+            widerstand = rho * laenge / (radius * radius * Math.PI)
             lb_out.Text = widerstand & " Ohm"
         Else
             If mode = 1 Then
                 ' CInt rounds a fractional frequency to a whole number.
                 frequenz = CInt(tb_frequenz.Text)
                 ' Conductivity in S/m, the reciprocal of the resistivity.
-                prospin = 1 / WStdArray(cb_material.SelectedIndex)
+                kappa = 1 / WStdArray(cb_material.SelectedIndex)
                 ' This is the square of the skin depth, 2/(omega*mu0*sigma) with mu0 = 4*pi*1e-7.
                 ' Copper at 50 Hz gives about 8.6e-5 m², a depth near 9.3 mm.
-                mu = 2 / (2 * Math.PI * frequenz * 4 * Math.PI * 10 ^ -7 * prospin)
+                delta2 = 2 / (2 * Math.PI * frequenz * 4 * Math.PI * 10 ^ -7 * kappa)
                 ' The current flows in a skin of area 2*pi*r*depth. Once the depth reaches half the
                 ' radius that is the whole cross-section, so R[AC] never falls below R[DC].
-                widerstand = Rbd * laenge / Math.Min(radius * radius * Math.PI, 2 * radius * Math.PI * Math.Sqrt(mu))
+                widerstand = rho * laenge / Math.Min(radius * radius * Math.PI, 2 * radius * Math.PI * Math.Sqrt(delta2))
                 lb_out.Text = widerstand & " Ohm"
             End If
         End If

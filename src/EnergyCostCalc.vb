@@ -13,7 +13,7 @@ Partial Class EnergyCostCalc
     ''' <summary>
     ''' Unit flag for tb_totw, kept equal to ComboBox1.SelectedIndex: 0 means kWatts, 1 means Watts.
     ''' </summary>
-    Dim a As Integer
+    Dim unit As Integer
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Close()
     End Sub
@@ -32,7 +32,7 @@ Partial Class EnergyCostCalc
         wat = CDec(tb_totw.Text)
         hpd = CDec(tb_hpd.Text)
         cost_kwh = CDec(tb_cpkwh.Text)
-        If a = 0 Then
+        If unit = 0 Then
             ' Power is already in kW, e.g. 0.1 * 5 * 0.20 = 0.10 per day.
             cost_day = wat * hpd * cost_kwh
             cost_week = cost_day * 7
@@ -43,7 +43,7 @@ Partial Class EnergyCostCalc
             tb_cpw.Text = cost_week
             tb_cpm.Text = cost_month
             tb_cpy.Text = cost_year
-        ElseIf a = 1 Then
+        ElseIf unit = 1 Then
             ' Watts are divided by 1000 to get kWh, e.g. 100 W * 5 h * 0.20 / 1000 = 0.10 per day.
             cost_day = wat * hpd * cost_kwh / 1000
             cost_week = cost_day * 7
@@ -67,16 +67,16 @@ Partial Class EnergyCostCalc
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' A SelectedIndex of -1 leaves the flag unchanged.
-        If ComboBox1.SelectedIndex = 1 And a = 0 Then
-            a = 1
+        If ComboBox1.SelectedIndex = 1 And unit = 0 Then
+            unit = 1
         End If
-        If ComboBox1.SelectedIndex = 0 And a = 1 Then
-            a = 0
+        If ComboBox1.SelectedIndex = 0 And unit = 1 Then
+            unit = 0
         End If
     End Sub
 
     Private Sub EnergyCostCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        a = 0
+        unit = 0
         ComboBox1.SelectedItem = ComboBox1.Items(0)
     End Sub
 

@@ -19,21 +19,21 @@ Public Class Ind_Parallele_RE_Leiter
     ''' makes CDec throw, and the caller reports it as wrong input.
     ''' </summary>
     Public Sub enter()
-        Dim d As Decimal = CDec(tb_perm.Text)
+        Dim perm As Decimal = CDec(tb_perm.Text)
         Dim l As Decimal = CDec(tb_laenge.Text)
-        Dim bb As Decimal = CDec(tb_b.Text)
-        Dim hh As Decimal = CDec(tb_h.Text)
+        Dim b As Decimal = CDec(tb_b.Text)
+        Dim h As Decimal = CDec(tb_h.Text)
         Dim L_ As Decimal
         ' MenuItem6 starts checked and the click handlers only swap the two, so exactly one branch
         ' always runs.
         If MenuItem6.Checked Then
             ' Example: µ=1, l=1, b=1, h=1 gives 2/π·ln(1.5) ≈ 0.258. With b = h = 0 the Decimal
             ' division throws.
-            L_ = 2 * d / Math.PI * l * Math.Log(1 + (bb / (bb + hh)))
+            L_ = 2 * perm / Math.PI * l * Math.Log(1 + (b / (b + h)))
             lb_out.Text = "Inductance [H]: " & CStr(L_)
         ElseIf MenuItem7.Checked Then
             ' Same inputs give 1/π·2/2 ≈ 0.318.
-            L_ = d / Math.PI * l * (2 * bb / (hh + bb))
+            L_ = perm / Math.PI * l * (2 * b / (h + b))
             lb_out.Text = "Inductance [H]: " & CStr(L_)
         End If
     End Sub

@@ -18,7 +18,7 @@ Public Class Kugelkondensator
     ''' Throws on empty or non-numeric text or on equal radii, so callers must catch.
     ''' </summary>
     Sub enter()
-        Dim r1, r2, epsilon, Q As Decimal
+        Dim r1, r2, epsilon, cap As Decimal
 
         ' The implicit String-to-Decimal conversion follows the current culture's number format.
         r1 = tb_r1.Text
@@ -26,8 +26,8 @@ Public Class Kugelkondensator
         epsilon = tb_epsilon.Text
         ' Capacitance C = 4·π·ε·r1·r2/(r2−r1). For r1 = 1, r2 = 2 and ε = 1 this gives about
         ' 25.13. Equal radii make the Decimal division throw.
-        Q = 4 * System.Math.PI * epsilon * (r1 * r2 / (r2 - r1))
-        lb_out.Text = "Capacity [F]: " + CType(Q, String)
+        cap = 4 * System.Math.PI * epsilon * (r1 * r2 / (r2 - r1))
+        lb_out.Text = "Capacity [F]: " + CType(cap, String)
 
     End Sub
 

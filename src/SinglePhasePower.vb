@@ -22,11 +22,11 @@ Partial Public Class SinglePhasePower
         Dim power_factor As Decimal
         voltage = tb_v.text
         power_factor = tb_pfactor.Text
-        Dim total3 As Decimal
+        Dim power As Decimal
         ' Plain product with no range check, e.g. 10 A × 230 V × 0.8 = 1840 W. A Decimal overflow
         ' throws here and is caught by the caller.
-        total3 = current * voltage * power_factor
-        lb_out.text = "Power [W]: " & total3
+        power = current * voltage * power_factor
+        lb_out.text = "Power [W]: " & power
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click

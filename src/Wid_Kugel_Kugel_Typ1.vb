@@ -11,21 +11,21 @@ Public Class Wid_Kugel_Kugel_Typ1
     End Sub
 
     Public Sub enter()
-        Dim rho As Decimal
-        Dim r4 As Decimal
-        Dim r3 As Decimal
+        Dim R As Decimal
+        Dim r2 As Decimal
+        Dim r1 As Decimal
         Dim kappa As Decimal
         ' Text converts to Decimal by the device culture; empty or non-numeric text throws.
-        r3 = tb_r1.Text
-        r4 = tb_r2.Text
+        r1 = tb_r1.Text
+        r2 = tb_r2.Text
         kappa = tb_kappa.Text
 
         ' Resistance between concentric spheres: (1/(4πκ))(1/r1 − 1/r2). Example: r1=1, r2=2, κ=1
         ' gives 0.5/(4π) ≈ 0.0398. The result is positive only when r1 < r2. A zero radius or κ
         ' throws, which the caller reports.
-        rho = ((1 / (4 * Math.PI * kappa)) * ((1 / r3) - (1 / r4)))
+        R = ((1 / (4 * Math.PI * kappa)) * ((1 / r1) - (1 / r2)))
 
-        lb_out.Text = "Resistance [Ohm]: " & rho
+        lb_out.Text = "Resistance [Ohm]: " & R
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click

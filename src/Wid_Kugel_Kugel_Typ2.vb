@@ -18,19 +18,19 @@ Public Class Wid_Kugel_Kugel_Typ2
     ''' Throws on invalid input; the only caller catches this and shows a message.
     ''' </summary>
     Sub enter()
-        Dim iResistance As Decimal
-        Dim iDistanceA As Decimal
-        Dim iKappa As Decimal
-        Dim iR1 As Decimal
+        Dim resistance As Decimal
+        Dim a As Decimal
+        Dim kappa As Decimal
+        Dim r1 As Decimal
         ' These implicit conversions use the current culture, and empty or non-numeric text throws
         ' here.
-        iR1 = tb_r1.Text
-        iDistanceA = tb_a.Text
-        iKappa = tb_kappa.Text
+        r1 = tb_r1.Text
+        a = tb_a.Text
+        kappa = tb_kappa.Text
         ' Zero radius, distance or kappa raises an exception, which the caller reports as wrong
         ' input. Example: kappa 1, r1 0.5 and a 1 give 1.5 / 2π, about 0.239 ohms.
-        iResistance = 1 / (2 * Math.PI * iKappa) * (1 / iR1 - 1 / (2 * iDistanceA))
-        lb_out.Text = "Resistance [Ohm]: " & iResistance
+        resistance = 1 / (2 * Math.PI * kappa) * (1 / r1 - 1 / (2 * a))
+        lb_out.Text = "Resistance [Ohm]: " & resistance
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click

@@ -16,7 +16,7 @@ Public Class Wid_Parallele_Leiter
     End Sub
 
     Sub enter()
-        Dim r, l, a, kappa, Wx As Decimal
+        Dim r, l, a, kappa, resistance As Decimal
 
         ' Text converts to Decimal by the current culture; empty or non-numeric text throws.
         r = tb_r1.Text
@@ -30,10 +30,10 @@ Public Class Wid_Parallele_Leiter
         ' Computes ln(x + sqrt(x*x - 1)) with x = a / r, so a must be at least r. Example: a = 2,
         ' r = 1, kappa = 1, l = 1 gives ln(3.732) / pi, about 0.419. A NaN or infinite result
         ' cannot be converted to Decimal and throws.
-        Wx = Math.Log((a / r) + Math.Sqrt((a / r) * (a / r) - 1)) / (Math.PI * kappa * l)
+        resistance = Math.Log((a / r) + Math.Sqrt((a / r) * (a / r) - 1)) / (Math.PI * kappa * l)
 
 
-        lb_out.Text = "Resistance [Ohm]: " & Wx
+        lb_out.Text = "Resistance [Ohm]: " & resistance
 
 
     End Sub
