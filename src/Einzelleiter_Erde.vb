@@ -24,7 +24,7 @@ Public Class Einzelleiter_Erde
         ' Ln(x + Sqrt(x*x - 1)) is arcosh(a/r1), so a must exceed r1. If a equals r1 the divisor
         ' is zero, and if a is less than r1 the Sqrt gives NaN; either way the conversion to
         ' Decimal throws. Example: a/r1 = 10, epsilon = 8.854E-12 and L = 1 give about 1.86E-11 F.
-        c = (System.Math.Pi * 2 * epsilon * L) / _
+        c = (System.Math.PI * 2 * epsilon * L) / _
                     (System.Math.Log(a / r1 + System.Math.Sqrt((a / r1) * (a / r1) - 1)))
 
         lb_out.Text = "Capacity [F]: " & c

@@ -20,7 +20,7 @@ Partial Public Class Ind_langeLuftspule
         Dim dblL As Decimal
 
         ' Permeability of free space µ0 = 4π·10^-7 H/m.
-        dblGeh = (4 * 3.141592653589793 * 10 ^ -7)
+        dblGeh = (4 * Math.PI * 10 ^ -7)
 
         ' CDec throws on empty or non-numeric text. It reads the decimal separator of the current
         ' culture.
@@ -30,7 +30,7 @@ Partial Public Class Ind_langeLuftspule
 
         ' Long-coil formula L = µ0·N²·π·R²/l. Example: N=100, R=0.01 m, l=0.1 m gives about
         ' 3.95e-5 H. A length of zero throws, as does a result too large for Decimal.
-        dblGeh = ((dblN * dblN * dblGeh) * (3.141592653589793 * dblR * dblR)) / dblL
+        dblGeh = ((dblN * dblN * dblGeh) * (Math.PI * dblR * dblR)) / dblL
 
         lb_out.Text = "Inductance [H]: " & dblGeh
 

@@ -32,7 +32,7 @@ Partial Public Class Wid_Zylinder_Zylinder
         ' R = ln(r2/r1) / (2·π·kappa·l). For r1 = 0.001, r2 = 0.002, kappa = 1, l = 1, this gives
         ' 0.6931 / 6.2832 ≈ 0.1103 Ohm. Zero r1 throws on division, and zero kappa or l gives
         ' infinity, which fails the Decimal conversion.
-        r = CType(Math.Log(r2 / r1) / (2 * 3.1415926535897931 * kappa * l), Decimal)
+        r = CType(Math.Log(r2 / r1) / (2 * Math.PI * kappa * l), Decimal)
         Me.lb_out.Text = "Resistance [Ohm]: " & CType(r, String)
 
     End Sub
