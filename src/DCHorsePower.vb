@@ -22,7 +22,7 @@ Partial Public Class DCHorsePower
         ' Efficiency is entered as a percent, so 74600 is 746 watts per horsepower times 100.
         ' Example: 10 A at 240 V and 90% gives 216000 / 74600, about 2.90 hp.
         Dim HP As Decimal = (current * voltage * efficiency) / 74600
-        lb_out.Text = "Horse Power: " & CStr(HP)
+        lb_out.Text = "Horse Power: " & HP
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click

@@ -114,7 +114,7 @@ Public Class Form3
                 If i = 0 Then
                     MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                 Else
-                    TextBox3.Text = CType(CType(w / Math.Pow(CType(i, Double), 2), Double), String)
+                    TextBox3.Text = CType(w / Math.Pow(i, 2), String)
                 End If
             End If
 
@@ -122,7 +122,7 @@ Public Class Form3
             If RadioButton1.Checked = True Then
                 i = CType(TextBox5.Text, Decimal)
                 r = CType(TextBox3.Text, Decimal)
-                TextBox1.Text = CType(CType(r, Double) * Math.Pow(CType(i, Double), 2), String)
+                TextBox1.Text = CType(r * Math.Pow(i, 2), String)
             End If
 
             If RadioButton4.Checked = True Then
@@ -134,7 +134,7 @@ Public Class Form3
                 If r = 0 Then
                     MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                 Else
-                    TextBox5.Text = CType(Math.Pow(CType(w / r, Double), 0.5), String)
+                    TextBox5.Text = CType(Math.Pow(w / r, 0.5), String)
                 End If
             End If
         End If
@@ -150,7 +150,7 @@ Public Class Form3
                 Else
                     ' Squaring is done in Double, so a large voltage does not overflow Decimal;
                     ' the text may come out in exponent form. Example: v=12, r=24 gives 6.
-                    TextBox1.Text = CType(Math.Pow(CType(v, Double), 2) / CType(r, Double), String)
+                    TextBox1.Text = CType(Math.Pow(v, 2) / r, String)
                 End If
             End If
 
@@ -160,7 +160,7 @@ Public Class Form3
                 ' r*w is multiplied in Decimal first, so an overflow still throws. A negative
                 ' product gives NaN, which is written as text rather than raising. Example: r=24,
                 ' w=6 gives 12.
-                TextBox4.Text = CType(Math.Pow(CType(r * w, Double), 0.5), String)
+                TextBox4.Text = CType(Math.Pow(r * w, 0.5), String)
             End If
 
             If RadioButton5.Checked = True Then
@@ -173,7 +173,7 @@ Public Class Form3
                     MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                 Else
                     ' Example: v=12, w=6 gives 24.
-                    TextBox3.Text = CType(Math.Pow(CType(v, Double), 2) / CType(w, Double), String)
+                    TextBox3.Text = CType(Math.Pow(v, 2) / w, String)
                 End If
             End If
         End If
@@ -183,7 +183,7 @@ Public Class Form3
                 r = CType(TextBox3.Text, Decimal)
                 i = CType(TextBox5.Text, Decimal)
                 ' Example: r=3, i=2 gives 12.
-                TextBox1.Text = CType(CType(r, Double) * Math.Pow(CType(i, Double), 2), String)
+                TextBox1.Text = CType(r * Math.Pow(i, 2), String)
             End If
 
             If RadioButton4.Checked = True Then
@@ -197,7 +197,7 @@ Public Class Form3
                 Else
                     ' w/r is divided in Decimal; a negative ratio puts NaN in the box. Example:
                     ' w=12, r=3 gives 2.
-                    TextBox5.Text = CType(Math.Pow(CType(w / r, Double), 0.5), String)
+                    TextBox5.Text = CType(Math.Pow(w / r, 0.5), String)
                 End If
             End If
 
@@ -211,7 +211,7 @@ Public Class Form3
                     MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                 Else
                     ' Example: w=12, i=2 gives 3.
-                    TextBox3.Text = CType(CType(w / Math.Pow(CType(i, Double), 2), Double), String)
+                    TextBox3.Text = CType(w / Math.Pow(i, 2), String)
                 End If
             End If
         End If

@@ -30,11 +30,11 @@ Public Class Ind_Parallele_RE_Leiter
             ' Example: µ=1, l=1, b=1, h=1 gives 2/π·ln(1.5) ≈ 0.258. With b = h = 0 the Decimal
             ' division throws.
             L_ = 2 * perm / Math.PI * l * Math.Log(1 + (b / (b + h)))
-            lb_out.Text = "Inductance [H]: " & CStr(L_)
+            lb_out.Text = "Inductance [H]: " & L_
         ElseIf MenuItem7.Checked Then
             ' Same inputs give 1/π·2/2 ≈ 0.318.
             L_ = perm / Math.PI * l * (2 * b / (h + b))
-            lb_out.Text = "Inductance [H]: " & CStr(L_)
+            lb_out.Text = "Inductance [H]: " & L_
         End If
     End Sub
 

@@ -25,7 +25,7 @@ Partial Public Class Ind_Parallele_R_Leiter
         ' gives 4E-7 · 3.246 ≈ 1.30E-6 H. r1 = 0 or a non-positive 2a/r1 throws.
         Dim ind As Decimal = perm / Math.PI * laenge * (Math.Log((2 * a) / r_1) + 0.25)
 
-        lb_out.Text = "Inductance [H]: " & CType(ind, String)
+        lb_out.Text = "Inductance [H]: " & ind
     End Sub
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         ' Hide the soft keyboard before the result or error shows.

@@ -16,7 +16,7 @@ Public Class SinglePhaseCurrHP
     ''' Each text converts implicitly to Decimal, so empty or non-numeric input throws before any
     ''' result is written.
     ''' </summary>
-    Sub [enter]()
+    Sub enter()
         'Enter values Single Phase Current
         Dim power As Decimal = tb_power.Text
         Dim Voltage As Decimal = tb_v.Text
@@ -37,7 +37,7 @@ Public Class SinglePhaseCurrHP
         'Ckeck for input values to be numeric
         Try
             'Call function to convert HP to Single Phase Current
-                [enter]()
+                enter()
         Catch ex As Exception
             'If a alphabetic character entered
             MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)

@@ -31,12 +31,7 @@ Partial Public Class SinglePhaseCurrKW
         Try
             enter()
         Catch ex As System.Exception
-            Dim button As System.Windows.Forms.MessageBoxButtons = MessageBoxButtons.OK
-            Dim icon As System.Windows.Forms.MessageBoxIcon = MessageBoxIcon.Asterisk
-            Dim iResult As System.Windows.Forms.DialogResult
-
-            'Display a message box
-            iResult = MessageBox.Show("Wrong Input", "Error", button, icon, MessageBoxDefaultButton.Button1)
+            MessageBox.Show("Wrong Input", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub

@@ -18,15 +18,15 @@ Partial Public Class SinglePhasePower
         Dim current, voltage As Decimal
         ' Implicit string-to-Decimal conversion uses the current culture; an empty or non-numeric
         ' field throws before lb_out is touched.
-        current = tb_curr.text
+        current = tb_curr.Text
         Dim power_factor As Decimal
-        voltage = tb_v.text
+        voltage = tb_v.Text
         power_factor = tb_pfactor.Text
         Dim power As Decimal
         ' Plain product with no range check, e.g. 10 A × 230 V × 0.8 = 1840 W. A Decimal overflow
         ' throws here and is caught by the caller.
         power = current * voltage * power_factor
-        lb_out.text = "Power [W]: " & power
+        lb_out.Text = "Power [W]: " & power
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click

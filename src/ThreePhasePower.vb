@@ -22,7 +22,7 @@ Public Class ThreePhasePower
         ' 1.732 approximates the square root of 3. For example, 10 A at 400 V with a power factor
         ' of 0.8 gives 10 * 400 * 1.732 * 0.8 = 5542.4 W.
         p = (curr * v * 1.732 * pfactor)
-        lb_out.Text = "Power [W]: " & CStr(p)
+        lb_out.Text = "Power [W]: " & p
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click

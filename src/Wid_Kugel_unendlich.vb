@@ -26,17 +26,16 @@ Public Class Wid_Kugel_unendlich
         ' Computed in Double; a zero radius or kappa gives Infinity, and storing that in a Decimal
         ' throws, so the caller shows the error. Example: r1 = 0.5, kappa = 0.01 gives 1 /
         ' (4π·0.005) ≈ 15.92 Ohm.
-        R_inf = 1 / (4 * Math.PI * CDbl(kappa) * CDbl(r1))
-        lb_out.Text = "Resistance [Ohm]: " & CStr(R_inf)
+        R_inf = 1 / (4 * Math.PI * kappa * r1)
+        lb_out.Text = "Resistance [Ohm]: " & R_inf
 
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        Dim ex As Exception
         InputPanel1.Enabled = False
         Try
             enter()
-        Catch ex
+        Catch ex As Exception
             'only correct input can be handled
             MessageBox.Show("Wrong Input", "Error", _
                             MessageBoxButtons.OK, MessageBoxIcon.Asterisk, _

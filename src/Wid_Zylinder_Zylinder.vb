@@ -33,7 +33,7 @@ Partial Public Class Wid_Zylinder_Zylinder
         ' 0.6931 / 6.2832 ≈ 0.1103 Ohm. Zero r1 throws on division, and zero kappa or l gives
         ' infinity, which fails the Decimal conversion.
         r = CType(Math.Log(r2 / r1) / (2 * Math.PI * kappa * l), Decimal)
-        Me.lb_out.Text = "Resistance [Ohm]: " & CType(r, String)
+        Me.lb_out.Text = "Resistance [Ohm]: " & r
 
     End Sub
 
