@@ -19,7 +19,7 @@ Public Class Ind_Ringpsule
 
     Sub enter()
         Dim miu, l, d, r, result As Decimal
-        miu = 0.00000125663706143592D ' Permeabilit hkonstante
+        miu = 0.00000125663706143592D ' Permeabilitätskonstante
         ' CDec throws on empty or non-numeric text, which the caller shows as "Wrong Input".
         r = CDec(tb_radius.Text)
         d = CDec(tb_d.Text)
