@@ -103,41 +103,6 @@ Public Class Form3
                 End If
             End If
         End If
-        If RadioButton8.Checked = True Then
-
-            If RadioButton5.Checked = True Then
-                w = CType(TextBox1.Text, Decimal)
-                i = CType(TextBox5.Text, Decimal)
-
-                'detection of division by zero
-
-                If i = 0 Then
-                    MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
-                Else
-                    TextBox3.Text = CType(w / Math.Pow(i, 2), String)
-                End If
-            End If
-
-
-            If RadioButton1.Checked = True Then
-                i = CType(TextBox5.Text, Decimal)
-                r = CType(TextBox3.Text, Decimal)
-                TextBox1.Text = CType(r * Math.Pow(i, 2), String)
-            End If
-
-            If RadioButton4.Checked = True Then
-                r = CType(TextBox3.Text, Decimal)
-                w = CType(TextBox1.Text, Decimal)
-
-                'detection of division by zero
-
-                If r = 0 Then
-                    MessageBox.Show("Division by zero exception", "Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
-                Else
-                    TextBox5.Text = CType(Math.Pow(w / r, 0.5), String)
-                End If
-            End If
-        End If
         If RadioButton9.Checked = True Then
             If RadioButton1.Checked = True Then
                 r = CType(TextBox3.Text, Decimal)
@@ -178,7 +143,8 @@ Public Class Form3
             End If
         End If
 
-        If RadioButton11.Checked = True Then
+        ' I² = W/R and W = I²·R are one formula, so both buttons use this block.
+        If RadioButton8.Checked = True Or RadioButton11.Checked = True Then
             If RadioButton1.Checked = True Then
                 r = CType(TextBox3.Text, Decimal)
                 i = CType(TextBox5.Text, Decimal)
